@@ -1,0 +1,20 @@
+Imports Tamir.SharpSsh
+Public Class Form1
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim suc As String
+        Dim user As String
+        suc = GetSetting("Prendario", "keys", "sucursal", "").ToUpper
+        user = GetSetting("Prendario", "keys", "User", "").ToUpper
+        MsgBox(suc)
+        Dim miGuid As Guid
+        Dim strGuid As String
+        miGuid = Guid.NewGuid()
+        strGuid = miGuid.ToString()
+        Dim s As New Tamir.SharpSsh.Sftp("192.168.1.77", "sftpuser", "CHANGE_ME")
+        s.Connect()
+        s.Put("c:\db\caja.s3db", "/var/www/db_mov/" & strGuid & ".db")
+        s.Close()
+        wb.Navigate("http://192.168.1.77/db_mov/?db=" & strGuid & "&suc=" & suc & "&user=" & user)
+    End Sub
+End Class

@@ -1,0 +1,44 @@
+Public Class inicio
+
+    Private Sub inicio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim operacion As String = Environment.GetCommandLineArgs(1)
+
+
+        If operacion.ToUpper = "INICIO" Then
+            Dim corte As New corte
+            corte.tipo = operacion
+            corte.Show()
+            Me.Close()
+            Me.Dispose()
+        ElseIf operacion.ToUpper = "CIERRE" Then
+            Dim corte1 As New corte
+            corte1.tipo = operacion
+            corte1.Show()
+            Me.Close()
+            Me.Dispose()
+        ElseIf operacion.ToUpper = "DOTABOVEDA" Then
+            Dim corte As New corte
+            corte.tipo = operacion
+            corte.Show()
+            Me.Close()
+            Me.Dispose()
+        ElseIf operacion.ToUpper = "GASTO" Then
+            Dim corte As New corte
+            corte.tipo = operacion
+            corte.Show()
+            Me.Close()
+            Me.Dispose()
+        End If
+
+
+    End Sub
+    Private Sub preload()
+
+        Dim corte As New corte
+        corte.tipo = "INICIO"
+        corte.Show()
+        Me.Close()
+        Me.Dispose()
+
+    End Sub
+End Class
