@@ -11,10 +11,11 @@ Public Class Form1
         Dim strGuid As String
         miGuid = Guid.NewGuid()
         strGuid = miGuid.ToString()
-        Dim s As New Tamir.SharpSsh.Sftp("192.168.1.77", "sftpuser", "CHANGE_ME")
+        Dim web As String = GetSetting("Prendario", "keys", "web", "192.168.1.77")
+        Dim s As New Tamir.SharpSsh.Sftp(web, "sftpuser", "CHANGE_ME")
         s.Connect()
         s.Put("c:\db\caja.s3db", "/var/www/db_mov/" & strGuid & ".db")
         s.Close()
-        wb.Navigate("http://192.168.1.77/db_mov/?db=" & strGuid & "&suc=" & suc & "&user=" & user)
+        wb.Navigate("http://" & web & "/db_mov/?db=" & strGuid & "&suc=" & suc & "&user=" & user)
     End Sub
 End Class

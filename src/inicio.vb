@@ -28,6 +28,16 @@ Public Class inicio
             corte.Show()
             Me.Close()
             Me.Dispose()
+        ElseIf operacion.ToUpper = "MOVS" Then
+            Dim movs As New movs
+            movs.Show()
+            Me.Close()
+            Me.Dispose()
+        ElseIf operacion.ToUpper = "MOVIMIENTOS" Then
+            Dim Form1 As New Form1
+            Form1.Show()
+            Me.Close()
+            Me.Dispose()
         End If
 
 

@@ -174,8 +174,9 @@ Public Class movs
         Actualiza_doc()
 
         ' All pages are removed and only page 1 is shown, so staff cannot skip ahead. Each button
-        ' replaces the current page with the next one.
-        For Each tb As TabPage In TabControl1.TabPages
+        ' replaces the current page with the next one, taking the focus out of it first: under Mono,
+        ' removing the page that holds the focus fails.
+        For Each tb As TabPage In TabControl1.TabPages.Cast(Of TabPage).ToList()
             TabControl1.Controls.Remove(tb)
         Next
         TabControl1.Controls.Add(TabPage1)
@@ -196,11 +197,13 @@ Public Class movs
         End With
     End Function
     Private Sub BTN1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN1.Click
+        TabControl1.Focus()
         TabControl1.Controls.Remove(TabPage1)
         TabControl1.Controls.Add(TabPage2)
     End Sub
 
     Private Sub BTN2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN2.Click
+        TabControl1.Focus()
         TabControl1.Controls.Remove(TabPage2)
         TabControl1.Controls.Add(TabPage3)
     End Sub
@@ -229,21 +232,25 @@ Public Class movs
         End If
     End Sub
     Private Sub btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3.Click
+        TabControl1.Focus()
         TabControl1.Controls.Remove(TabPage3)
         TabControl1.Controls.Add(TabPage4)
     End Sub
 
     Private Sub btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn4.Click
+        TabControl1.Focus()
         TabControl1.Controls.Remove(TabPage4)
         TabControl1.Controls.Add(TabPage5)
     End Sub
 
     Private Sub btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn5.Click
+        TabControl1.Focus()
         TabControl1.Controls.Remove(TabPage5)
         TabControl1.Controls.Add(TabPage6)
     End Sub
 
     Private Sub btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn6.Click
+        TabControl1.Focus()
         TabControl1.Controls.Remove(TabPage6)
         TabControl1.Controls.Add(TabPage7)
     End Sub
@@ -251,6 +258,7 @@ Public Class movs
     Private Sub btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn7.Click
         MsgBox("Todos tus los documentos fueron revisados, ahora aplicaremos todos los movimientos")
         ' The closing screen is shown before this form closes and is disposed.
+        corte.tipo = "CIERRE"
         corte.Show()
         Me.Close()
         Me.Dispose()
