@@ -7,24 +7,24 @@ Module Caja
 
     'Runs SQL on dorronor with the values as @p0, @p1... and returns the first value.
     Public Function Db(ByVal sql As String, ParamArray values() As Object) As Object
-        Using conn As New Npgsql.NpgsqlConnection("Host=" & GetSetting("Prendario", "keys", "server") & ";Database=dorronor;Username=postgres;Password=CHANGE_ME")
-            Using cmd As New Npgsql.NpgsqlCommand(sql, conn)
-                For i As Integer = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, values(i))
-                Next
-                conn.Open()
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
+        Return Scalar(New Npgsql.NpgsqlConnection("Host=" & GetSetting("Prendario", "keys", "server") & ";Database=dorronor;Username=postgres;Password=CHANGE_ME"), sql, values)
     End Function
 
     'The same on the user's cash box.
     Public Function Lite(ByVal sql As String, ParamArray values() As Object) As Object
         Dim file As String = IO.Path.Combine(GetSetting("Prendario", "keys", "home"), Environment.UserName.ToUpper, "caja.s3db")
-        Using conn As New System.Data.SQLite.SQLiteConnection("Data Source=" & file & ";")
-            Using cmd As New System.Data.SQLite.SQLiteCommand(sql, conn)
+        Return Scalar(New System.Data.SQLite.SQLiteConnection("Data Source=" & file & ";"), sql, values)
+    End Function
+
+    Private Function Scalar(ByVal conn As Common.DbConnection, ByVal sql As String, ByVal values() As Object) As Object
+        Using conn
+            Using cmd = conn.CreateCommand()
+                cmd.CommandText = sql
                 For i As Integer = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                    Dim parameter = cmd.CreateParameter()
+                    parameter.ParameterName = "@p" & i
+                    parameter.Value = values(i)
+                    cmd.Parameters.Add(parameter)
                 Next
                 conn.Open()
                 Return cmd.ExecuteScalar()
@@ -80,26 +80,42 @@ Module Caja
     End Sub
 End Module
 
+'Each test starts from empty tables with an answerer of message boxes, and ends with its forms
+'closed.
+Public MustInherit Class FormTests
+    Implements IDisposable
+
+    Protected ReadOnly boxes As MessageBoxes
+
+    Protected Sub New()
+        Reset()
+        boxes = New MessageBoxes
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        boxes.Dispose()
+        For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
+            form.Dispose()
+        Next
+    End Sub
+End Class
+
 'Answers the message boxes that the forms show, in turn (OK once the answers run out), and keeps
 'their texts.
 Public Class MessageBoxes
     Implements IDisposable
 
     Public ReadOnly Shown As New List(Of String)
-    Private ReadOnly answers As Queue(Of DialogResult)
+    Public ReadOnly Answers As New Queue(Of DialogResult)
     Private ReadOnly answered As New List(Of Form)
     Private WithEvents timer As New Timer With {.Interval = 50, .Enabled = True}
-
-    Public Sub New(ParamArray answers() As DialogResult)
-        Me.answers = New Queue(Of DialogResult)(answers)
-    End Sub
 
     Private Sub timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
         For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
             If box.GetType.Name = "MessageBoxForm" AndAlso Not answered.Contains(box) Then
                 answered.Add(box)
                 Shown.Add(box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
-                box.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+                box.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
             End If
         Next
     End Sub

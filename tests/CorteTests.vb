@@ -1,19 +1,5 @@
 Public Class CorteTests
-    Implements IDisposable
-
-    Private ReadOnly boxes As MessageBoxes
-
-    Public Sub New()
-        Reset()
-        boxes = New MessageBoxes(DialogResult.Yes)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        boxes.Dispose()
-        For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
-            form.Dispose()
-        Next
-    End Sub
+    Inherits FormTests
 
     <Fact>
     Public Sub CountsTheTotal()
@@ -96,34 +82,23 @@ Public Class CorteTests
         Assert.Empty(Tickets())
     End Sub
 
-    <Fact>
-    Public Sub DotacionPostsACargoAndPrintsTwoTickets()
-        Dim corte = Abre("DOTABOVEDA")
+    <Theory>
+    <InlineData("DOTABOVEDA", "SE INGRESARAN {0} A TU CAJA, ES CORRECTO?", "DOTACION DE CAJA", "CARGO", "DOTACION DE BOVEDA")>
+    <InlineData("GASTO", "SE DEDUCIRAN {0} DE TU CAJA, ES CORRECTO?", "GASTO EN EFECTIVO", "ABONO", "GASTO EN EFECTIVO")>
+    Public Sub DotacionAndGastoPostTheConceptAndPrintTwoTickets(ByVal tipo As String, ByVal pregunta As String, ByVal operacion As String, ByVal movimiento As String, ByVal titulo As String)
+        boxes.Answers.Enqueue(DialogResult.Yes)
+        Dim corte = Abre(tipo)
         Find(corte, "txt500").Text = "2"
         Find(corte, "txt_nota").Text = "CAMBIO"
         Click(corte, "KryptonButton1")
 
-        Assert.Equal({"SE INGRESARAN " & 1000.ToString("C2") & " A TU CAJA, ES CORRECTO?"}, boxes.Shown)
-        Assert.Equal(1000.0, CDbl(Lite("select capital from tmp_dinero where operacion = 'DOTACION DE CAJA' and concepto = 'CAMBIO' and tipo = 'CARGO' and usuario = @p0", User)))
+        Assert.Equal({String.Format(pregunta, 1000.ToString("C2"))}, boxes.Shown)
+        Assert.Equal(1000.0, CDbl(Lite("select capital from tmp_dinero where operacion = @p0 and concepto = 'CAMBIO' and tipo = @p1 and usuario = @p2", operacion, movimiento, User)))
         Dim tikets = Tickets()
         Assert.Equal(2, tikets.Length)
-        Assert.All(tikets, Sub(t) Assert.Contains("@titulo: DOTACION DE BOVEDA", t))
+        Assert.All(tikets, Sub(t) Assert.Contains("@titulo: " & titulo, t))
         Assert.All(tikets, Sub(t) Assert.Contains("@nota: CAMBIO", t))
-    End Sub
-
-    <Fact>
-    Public Sub GastoPostsAnAbonoAndPrintsTwoTickets()
-        Dim corte = Abre("GASTO")
-        Find(corte, "txt200").Text = "1"
-        Find(corte, "txt_nota").Text = "PAPELERIA"
-        Click(corte, "KryptonButton1")
-
-        Assert.Equal({"SE DEDUCIRAN " & 200.ToString("C2") & " DE TU CAJA, ES CORRECTO?"}, boxes.Shown)
-        Assert.Equal(200.0, CDbl(Lite("select capital from tmp_dinero where operacion = 'GASTO EN EFECTIVO' and concepto = 'PAPELERIA' and tipo = 'ABONO' and usuario = @p0", User)))
-        Dim tikets = Tickets()
-        Assert.Equal(2, tikets.Length)
-        Assert.All(tikets, Sub(t) Assert.Contains("@titulo: GASTO EN EFECTIVO", t))
-        Assert.All(tikets, Sub(t) Assert.Contains("@monto: 200", t))
+        Assert.All(tikets, Sub(t) Assert.Contains("@monto: 1000", t))
     End Sub
 
     'A concept and an amount above 0 are needed, and No posts nothing.
@@ -131,22 +106,20 @@ Public Class CorteTests
     <InlineData("DOTABOVEDA")>
     <InlineData("GASTO")>
     Public Sub DotacionAndGastoCheckTheirInput(ByVal tipo As String)
-        boxes.Dispose()
-        Using boxes As New MessageBoxes(DialogResult.OK, DialogResult.OK, DialogResult.No)
-            Dim corte = Abre(tipo)
-            Find(corte, "txt100").Text = "1"
-            Click(corte, "KryptonButton1")
-            Find(corte, "txt_nota").Text = "RENTA"
-            Find(corte, "txt100").Text = ""
-            Click(corte, "KryptonButton1")
-            Find(corte, "txt100").Text = "1"
-            Click(corte, "KryptonButton1")
+        Dim corte = Abre(tipo)
+        Find(corte, "txt100").Text = "1"
+        Click(corte, "KryptonButton1")
+        Find(corte, "txt_nota").Text = "RENTA"
+        Find(corte, "txt100").Text = ""
+        Click(corte, "KryptonButton1")
+        boxes.Answers.Enqueue(DialogResult.No)
+        Find(corte, "txt100").Text = "1"
+        Click(corte, "KryptonButton1")
 
-            Assert.Equal(3, boxes.Shown.Count)
-            Assert.Equal({"CONCEPTO NO VALIDO", "VALOR INCORRECTO"}, boxes.Shown.Take(2))
-            Assert.Equal(0L, Lite("select count(*) from tmp_dinero"))
-            Assert.Empty(Tickets())
-            Assert.True(corte.IsDisposed)
-        End Using
+        Assert.Equal(3, boxes.Shown.Count)
+        Assert.Equal({"CONCEPTO NO VALIDO", "VALOR INCORRECTO"}, boxes.Shown.Take(2))
+        Assert.Equal(0L, Lite("select count(*) from tmp_dinero"))
+        Assert.Empty(Tickets())
+        Assert.True(corte.IsDisposed)
     End Sub
 End Class

@@ -1,18 +1,5 @@
 Public Class MovsTests
-    Implements IDisposable
-
-    Private ReadOnly boxes As New MessageBoxes
-
-    Public Sub New()
-        Reset()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        boxes.Dispose()
-        For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
-            form.Dispose()
-        Next
-    End Sub
+    Inherits FormTests
 
     'Opens movs as inicio does.
     Private Function Abre() As prendario_movimientos.movs
