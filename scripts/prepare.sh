@@ -37,6 +37,7 @@ inicio=$(tr '\n' ' ' 2>/dev/null < "$keys/values.xml" | grep -o '<value name="in
 cat > "$keys/values.xml" <<XML
 <values>
 <value name="server" type="string">localhost</value>
+<value name="password" type="string">CHANGE_ME</value>
 <value name="web" type="string">127.0.0.1</value>
 <value name="home" type="string">$dir</value>
 <value name="user" type="string">$user</value>

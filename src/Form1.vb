@@ -14,8 +14,11 @@ Public Class Form1
         Dim web As String = GetSetting("Prendario", "keys", "web", "192.168.1.77")
         Dim s As New Tamir.SharpSsh.Sftp(web, "sftpuser", "CHANGE_ME")
         s.Connect()
-        s.Put("c:\db\caja.s3db", "/var/www/db_mov/" & strGuid & ".db")
-        s.Close()
+        Try
+            s.Put("c:\db\caja.s3db", "/var/www/db_mov/" & strGuid & ".db")
+        Finally
+            s.Close()
+        End Try
         wb.Navigate("http://" & web & "/db_mov/?db=" & strGuid & "&suc=" & suc & "&user=" & user)
     End Sub
 End Class

@@ -29,7 +29,7 @@ Module funciones
         Dim cadena As New NpgsqlConnectionStringBuilder
         cadena.Database = "dorronor"
         cadena.Host = GetSetting("Prendario", "Keys", "server", "")
-        cadena.Password = "CHANGE_ME"
+        cadena.Password = GetSetting("Prendario", "Keys", "password", "")
         cadena.UserName = "postgres"
         cadena.Timeout = 1000
         Return cadena.ConnectionString

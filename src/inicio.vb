@@ -1,7 +1,7 @@
 Public Class inicio
 
     Private Sub inicio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim operacion As String = Environment.GetCommandLineArgs(1)
+        Dim operacion As String = If(Environment.GetCommandLineArgs.Length > 1, Environment.GetCommandLineArgs(1), "").ToUpper
 
 
         If operacion.ToUpper = "INICIO" Then

@@ -20,7 +20,7 @@ Public Class movs
             eval = False
             tmp = DateDiff(DateInterval.Second, inicio, fin)
             ' Setting lock_tec to 0 turns off the scanner-speed check.
-            If GetSetting("Prendario", "keys", "lock_tec") = 0 Then
+            If GetSetting("Prendario", "keys", "lock_tec", "1") = 0 Then
                 tmp = 0
             End If
             If tmp >= 1 Then
@@ -61,9 +61,9 @@ Public Class movs
         ' Codes of five characters or fewer are ignored without a message.
         If doc.Length > 5 Then
             Dim tmpbool As Boolean = False
-            ' Renewal codes on this step must contain exactly one dash. Only the part before the
-            ' dash is kept.
-            If doc.Split("-").Count <> 2 Then
+            ' Renewal codes on this step must contain exactly one dash, with more than five
+            ' characters before it. Only the part before the dash is kept.
+            If doc.Split("-").Count <> 2 OrElse doc.Split("-")(0).Length <= 5 Then
                 MessageBox.Show("Contrato no Valido", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
@@ -115,6 +115,7 @@ Public Class movs
                 doc = doc.Split("-")(0)
                 tmpbool = True
             End If
+            If doc.Length <= 5 Then Exit Sub
             doc = doc.Substring(5, doc.Length - 5)
             Dim tmpdoc As String = doc
             doc = Val("&h" & doc) 'Conviertre documento a numeros 
@@ -190,7 +191,7 @@ Public Class movs
         With New NpgsqlConnectionStringBuilder
             .Database = "dorronor"
             .Host = GetSetting("Prendario", "Keys", "server")
-            .Password = "CHANGE_ME"
+            .Password = GetSetting("Prendario", "Keys", "password")
             .UserName = "postgres"
             .Timeout = 1000
             driver = .ConnectionString

@@ -4,10 +4,11 @@ Module Caja
     Public ReadOnly User As String = GetSetting("Prendario", "keys", "user")
     Public ReadOnly Ticket As String = GetSetting("Prendario", "keys", "ticket")
     Public ReadOnly Procesado As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetSetting("Prendario", "keys", "procesa")), "procesa.log")
+    Public ReadOnly Password As String = GetSetting("Prendario", "keys", "password")
 
     'Runs SQL on dorronor with the values as @p0, @p1... and returns the first value.
     Public Function Db(ByVal sql As String, ParamArray values() As Object) As Object
-        Return Scalar(New Npgsql.NpgsqlConnection("Host=" & GetSetting("Prendario", "keys", "server") & ";Database=dorronor;Username=postgres;Password=CHANGE_ME"), sql, values)
+        Return Scalar(New Npgsql.NpgsqlConnection("Host=" & GetSetting("Prendario", "keys", "server") & ";Database=dorronor;Username=postgres;Password=" & Password), sql, values)
     End Function
 
     'The same on the user's cash box.
@@ -37,6 +38,7 @@ Module Caja
         Lite("delete from tmp_dinero")
         IO.File.Delete(Ticket)
         SaveSetting("Prendario", "keys", "lock_tec", "1")
+        SaveSetting("Prendario", "keys", "password", Password)
     End Sub
 
     'A movement of the cash box, as the pawnshop's main system writes it.

@@ -38,6 +38,14 @@ Public Class CorteTests
         Assert.Equal(0L, Lite("select count(*) from tmp_dinero"))
     End Sub
 
+    'The database password is the setting password.
+    <Fact>
+    Public Sub InicioConnectsWithThePasswordSetting()
+        Dim corte = Abre("INICIO")
+        SaveSetting("Prendario", "keys", "password", "otra")
+        Assert.Throws(Of Npgsql.PostgresException)(Sub() Click(corte, "KryptonButton1"))
+    End Sub
+
     <Fact>
     Public Sub CierrePostsTheSurplusAndTheClosing()
         SaveSetting("Prendario", "keys", "inicio", "2026-01-01")

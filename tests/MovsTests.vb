@@ -45,6 +45,15 @@ Public Class MovsTests
         Assert.Single(boxes.Shown)
     End Sub
 
+    'The database password is the setting password.
+    <Fact>
+    Public Sub ConnectsWithThePasswordSetting()
+        Dim movs = Abre()
+        SaveSetting("Prendario", "keys", "password", "otra")
+        Dim fallo = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Scan(Find(movs, "txtnuevo"), "ABCDE1F"))
+        Assert.IsType(Of Npgsql.PostgresException)(fallo.InnerException)
+    End Sub
+
     'Each box reads the code after its first five characters, up to a dash, as hexadecimal.
     <Fact>
     Public Sub EachBoxSavesItsScans()
@@ -68,12 +77,15 @@ Public Class MovsTests
         Assert.Equal(Enumerable.Repeat("Contrato no Valido", 3), boxes.Shown)
     End Sub
 
-    'A code typed by hand, slower than a scanner, is refused unless lock_tec is 0.
+    'A code typed by hand, slower than a scanner, is refused unless lock_tec is 0, also where
+    'lock_tec was never written.
     <Fact>
     Public Sub HandTypingIsRefused()
         Dim movs = Abre()
         Scan(Find(movs, "txtnuevo"), "ABCDE1F", 1500)
         Assert.Single(boxes.Shown, Function(texto) texto.StartsWith("Ingresa El Dato con Escanner"))
+        DeleteSetting("Prendario", "keys", "lock_tec")
+        Scan(Find(movs, "txtnuevo"), "ABCDE1F", 1500)
         Assert.Equal(0L, Db("select count(*) from confirma_nuevos"))
 
         SaveSetting("Prendario", "keys", "lock_tec", "0")
