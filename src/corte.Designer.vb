@@ -35,7 +35,7 @@ Partial Class corte
         Me.Label15 = New System.Windows.Forms.Label()
         Me.txt005 = New System.Windows.Forms.TextBox()
         Me.Label14 = New System.Windows.Forms.Label()
-        Me.ttx010 = New System.Windows.Forms.TextBox()
+        Me.txt010 = New System.Windows.Forms.TextBox()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.txt020 = New System.Windows.Forms.TextBox()
         Me.Label9 = New System.Windows.Forms.Label()
@@ -104,7 +104,7 @@ Partial Class corte
         Me.Panel1.Controls.Add(Me.Label15)
         Me.Panel1.Controls.Add(Me.txt005)
         Me.Panel1.Controls.Add(Me.Label14)
-        Me.Panel1.Controls.Add(Me.ttx010)
+        Me.Panel1.Controls.Add(Me.txt010)
         Me.Panel1.Controls.Add(Me.Label8)
         Me.Panel1.Controls.Add(Me.txt020)
         Me.Panel1.Controls.Add(Me.Label9)
@@ -224,14 +224,14 @@ Partial Class corte
         Me.Label14.TabIndex = 25
         Me.Label14.Text = "$0.10"
         '
-        'ttx010
+        'txt010
         '
-        Me.ttx010.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ttx010.Location = New System.Drawing.Point(274, 235)
-        Me.ttx010.Name = "ttx010"
-        Me.ttx010.Size = New System.Drawing.Size(137, 31)
-        Me.ttx010.TabIndex = 24
-        Me.ttx010.Tag = "0.10"
+        Me.txt010.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt010.Location = New System.Drawing.Point(274, 235)
+        Me.txt010.Name = "txt010"
+        Me.txt010.Size = New System.Drawing.Size(137, 31)
+        Me.txt010.TabIndex = 24
+        Me.txt010.Tag = "0.10"
         '
         'Label8
         '
@@ -526,7 +526,7 @@ Partial Class corte
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents txt005 As System.Windows.Forms.TextBox
     Friend WithEvents Label14 As System.Windows.Forms.Label
-    Friend WithEvents ttx010 As System.Windows.Forms.TextBox
+    Friend WithEvents txt010 As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents txt020 As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
