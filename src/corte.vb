@@ -150,7 +150,7 @@ Public Class corte
 
 
         Dim TOTALARRENDADO As Double = Val(txt_total.Tag)
-        Dim sistema As Double = cacula_caja()
+        Dim sistema As Double = calcula_caja()
         Dim sobran As Double
         ' Closing is refused only when the system balance exceeds the count. Any excess is posted
         ' as SOBRANTE before the closing entry.

@@ -34,7 +34,7 @@ Module funciones
         cadena.Timeout = 1000
         Return cadena.ConnectionString
     End Function
-    Function cacula_caja()
+    Function calcula_caja()
         Dim total As Double = 0
         Dim CARGO, ABONO As Double
         CARGO = 0
