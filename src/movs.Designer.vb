@@ -46,7 +46,7 @@ Partial Class movs
         Me.Label8 = New System.Windows.Forms.Label
         Me.Label14 = New System.Windows.Forms.Label
         Me.txtre = New System.Windows.Forms.TextBox
-        Me.txt_re = New System.Windows.Forms.Label
+        Me.re_falta = New System.Windows.Forms.Label
         Me.TabPage4 = New System.Windows.Forms.TabPage
         Me.btn4 = New ComponentFactory.Krypton.Toolkit.KryptonButton
         Me.Label11 = New System.Windows.Forms.Label
@@ -284,7 +284,7 @@ Partial Class movs
         Me.TabPage3.Controls.Add(Me.Label8)
         Me.TabPage3.Controls.Add(Me.Label14)
         Me.TabPage3.Controls.Add(Me.txtre)
-        Me.TabPage3.Controls.Add(Me.txt_re)
+        Me.TabPage3.Controls.Add(Me.re_falta)
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
         Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
@@ -347,17 +347,17 @@ Partial Class movs
         Me.txtre.Size = New System.Drawing.Size(179, 38)
         Me.txtre.TabIndex = 10
         '
-        'txt_re
+        're_falta
         '
-        Me.txt_re.AutoSize = True
-        Me.txt_re.BackColor = System.Drawing.Color.Transparent
-        Me.txt_re.Font = New System.Drawing.Font("Courier New", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt_re.ForeColor = System.Drawing.Color.Black
-        Me.txt_re.Location = New System.Drawing.Point(165, 91)
-        Me.txt_re.Name = "txt_re"
-        Me.txt_re.Size = New System.Drawing.Size(26, 27)
-        Me.txt_re.TabIndex = 13
-        Me.txt_re.Text = "0"
+        Me.re_falta.AutoSize = True
+        Me.re_falta.BackColor = System.Drawing.Color.Transparent
+        Me.re_falta.Font = New System.Drawing.Font("Courier New", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.re_falta.ForeColor = System.Drawing.Color.Black
+        Me.re_falta.Location = New System.Drawing.Point(165, 91)
+        Me.re_falta.Name = "re_falta"
+        Me.re_falta.Size = New System.Drawing.Size(26, 27)
+        Me.re_falta.TabIndex = 13
+        Me.re_falta.Text = "0"
         '
         'TabPage4
         '
@@ -748,7 +748,7 @@ Partial Class movs
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents txtre As System.Windows.Forms.TextBox
-    Friend WithEvents txt_re As System.Windows.Forms.Label
+    Friend WithEvents re_falta As System.Windows.Forms.Label
     Friend WithEvents btn4 As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage6 As System.Windows.Forms.TabPage

@@ -160,7 +160,7 @@ Public Class movs
                 cmd.Parameters.Clear()
                 cmd.Parameters.AddWithValue("@user", GetSetting("Prendario", "keys", "User"))
                 connection.Open()
-                txt_re.Text = cmd.ExecuteScalar
+                re_falta.Text = cmd.ExecuteScalar
                 connection.Close()
             End Using
         End Using
@@ -225,8 +225,8 @@ Public Class movs
         End If
     End Sub
 
-    Private Sub txt_re_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_re.TextChanged
-        If Val(txt_re.Text) = 0 Then
+    Private Sub re_falta_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles re_falta.TextChanged
+        If Val(re_falta.Text) = 0 Then
             btn3.Enabled = True
         Else
             btn3.Enabled = False
