@@ -60,7 +60,6 @@ Public Class movs
     Private Sub AgregaRe(ByVal doc As String)
         ' Codes of five characters or fewer are ignored without a message.
         If doc.Length > 5 Then
-            Dim tmpbool As Boolean = False
             ' Renewal codes on this step must contain exactly one dash, with more than five
             ' characters before it. Only the part before the dash is kept.
             If doc.Split("-").Count <> 2 OrElse doc.Split("-")(0).Length <= 5 Then
@@ -68,11 +67,9 @@ Public Class movs
                 Exit Sub
             End If
             doc = doc.Split("-")(0)
-            tmpbool = True
             ' The first five characters are dropped and the rest is read as hexadecimal. For
             ' example, "ABCDE1F-9" keeps "ABCDE1F", then "1F", and stores "31".
             doc = doc.Substring(5, doc.Length - 5)
-            Dim tmpdoc As String = doc
             doc = Val("&h" & doc)
             Using Connection As New NpgsqlConnection(driver)
                 Using command As New NpgsqlCommand("insert into confirma_refrendos_e (referencia,fecha) values(@ref,current_date)", Connection)
@@ -86,16 +83,12 @@ Public Class movs
     End Sub
     Private Sub AgregaRC(ByVal doc As String)
         If doc.Length > 5 Then
-            Dim tmpbool As Boolean = False
             ' This step rejects codes with exactly one dash, the opposite of AgregaRe.
             If doc.Split("-").Count = 2 Then
-                doc = doc.Split("-")(0)
-                tmpbool = True
                 MessageBox.Show("Contrato no Valido", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             doc = doc.Substring(5, doc.Length - 5)
-            Dim tmpdoc As String = doc
             doc = Val("&h" & doc) 'Conviertre documento a numeros 
             Using Connection As New NpgsqlConnection(driver)
                 Using command As New NpgsqlCommand("insert into confirma_refrendos (referencia,fecha) values(@ref,current_date)", Connection)
