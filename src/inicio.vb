@@ -4,36 +4,36 @@ Public Class inicio
         Dim operacion As String = If(Environment.GetCommandLineArgs.Length > 1, Environment.GetCommandLineArgs(1), "").ToUpper
 
 
-        If operacion.ToUpper = "INICIO" Then
+        If operacion = "INICIO" Then
             Dim corte As New corte
             corte.tipo = operacion
             corte.Show()
             Me.Close()
             Me.Dispose()
-        ElseIf operacion.ToUpper = "CIERRE" Then
-            Dim corte1 As New corte
-            corte1.tipo = operacion
-            corte1.Show()
-            Me.Close()
-            Me.Dispose()
-        ElseIf operacion.ToUpper = "DOTABOVEDA" Then
+        ElseIf operacion = "CIERRE" Then
             Dim corte As New corte
             corte.tipo = operacion
             corte.Show()
             Me.Close()
             Me.Dispose()
-        ElseIf operacion.ToUpper = "GASTO" Then
+        ElseIf operacion = "DOTABOVEDA" Then
             Dim corte As New corte
             corte.tipo = operacion
             corte.Show()
             Me.Close()
             Me.Dispose()
-        ElseIf operacion.ToUpper = "MOVS" Then
+        ElseIf operacion = "GASTO" Then
+            Dim corte As New corte
+            corte.tipo = operacion
+            corte.Show()
+            Me.Close()
+            Me.Dispose()
+        ElseIf operacion = "MOVS" Then
             Dim movs As New movs
             movs.Show()
             Me.Close()
             Me.Dispose()
-        ElseIf operacion.ToUpper = "MOVIMIENTOS" Then
+        ElseIf operacion = "MOVIMIENTOS" Then
             Dim Form1 As New Form1
             Form1.Show()
             Me.Close()
