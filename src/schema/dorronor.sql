@@ -1,4 +1,4 @@
--- PostgreSQL database dorronor: the tables and views that the cash jobs and the document review use.
+-- PostgreSQL database dorronor: the tables and views that the cash operations and the document review use.
 
 -- Vault and other accounts; cuenta '111' is the vault.
 CREATE TABLE IF NOT EXISTS cuentas (
