@@ -6,7 +6,7 @@ Public Class movs
     Private inicio As DateTime
     Private fin As DateTime
     Private eval As Boolean = False
-    Private tmp As Integer = 0
+    Private segundos As Integer = 0
     Public Declare Function BlockInput Lib "User32" (ByVal fBlockit As Boolean) As Boolean
     Public Function lite_caja() As String
         lite_caja = "Data Source=c:\db\caja.s3db;"
@@ -18,13 +18,13 @@ Public Class movs
     Private Sub key_press(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If e.KeyChar = Chr(13) Then
             eval = False
-            tmp = DateDiff(DateInterval.Second, inicio, fin)
+            segundos = DateDiff(DateInterval.Second, inicio, fin)
             ' Setting lock_tec to 0 turns off the scanner-speed check.
             If GetSetting("Prendario", "keys", "lock_tec", "1") = 0 Then
-                tmp = 0
+                segundos = 0
             End If
-            If tmp >= 1 Then
-                MessageBox.Show("Ingresa El Dato con Escanner " & tmp, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If segundos >= 1 Then
+                MessageBox.Show("Ingresa El Dato con Escanner " & segundos, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
                 ' An empty box returns here, before the box is cleared and the times are reset.
                 If sender.Text.Length = 0 Then Exit Sub
